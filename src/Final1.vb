@@ -4,7 +4,7 @@ Public Class Final1
         MessageBox.Show("Você pede pro seu amigo ricão te levar de Helicrosptero até o ultimo andar do teto invertido.")
         ' Hidden rather than closed, so this form stays alive until the application exits.
         Me.Hide()
-        FinalTOP.Show()
+        FinalTOP_ElevadorMirrorsEdge.Show()
 
     End Sub
 

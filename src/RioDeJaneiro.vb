@@ -266,7 +266,7 @@ Public Class RioDeJaneiro
         ' Hide rather than close, so this form and its running timers stay alive while the Dubai
         ' form is shown.
         Me.Hide()
-        Dubai.Show()
+        Final1.Show()
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
