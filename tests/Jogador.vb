@@ -1,0 +1,51 @@
+Imports System.Reflection
+
+''' <summary>
+''' Plays the game's forms as a player would: clicks, lets their timers run, and answers every
+''' MessageBox, recording its text. Under Mono a MessageBox is a form in Application.OpenForms.
+''' </summary>
+Module Jogador
+    Private ReadOnly TextoDaCaixa As FieldInfo =
+        GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    ''' <summary>Clicks the control; returns the texts of the messages it showed.</summary>
+    Function Clicar(controle As Control) As List(Of String)
+        Return Responder(Sub()
+                             If TypeOf controle Is Button Then
+                                 DirectCast(controle, Button).PerformClick()
+                             Else
+                                 GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {EventArgs.Empty})
+                             End If
+                         End Sub)
+    End Function
+
+    ''' <summary>Pumps the form's timers until the condition holds, failing after the time limit.</summary>
+    Function Esperar(condicao As Func(Of Boolean), Optional segundos As Integer = 30) As List(Of String)
+        Return Responder(Sub()
+                             Dim limite = DateTime.Now.AddSeconds(segundos)
+                             Do Until condicao()
+                                 Assert.True(DateTime.Now < limite, "the game did not get there in time")
+                                 Application.DoEvents()
+                                 Threading.Thread.Sleep(5)
+                             Loop
+                         End Sub)
+    End Function
+
+    Private Function Responder(acao As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Using fechador As New Timer With {.Interval = 20}
+            AddHandler fechador.Tick, Sub()
+                                          For Each caixa In Application.OpenForms.Cast(Of Form)().Where(Function(f) TextoDaCaixa.DeclaringType.IsInstanceOfType(f)).ToList()
+                                              textos.Add(CStr(TextoDaCaixa.GetValue(caixa)))
+                                              caixa.Close()
+                                          Next
+                                      End Sub
+            ' Under Mono, Application.Exit leaves a quit message behind that would end the next modal
+            ' loop at once; pumping first takes it.
+            Application.DoEvents()
+            fechador.Start()
+            acao()
+        End Using
+        Return textos
+    End Function
+End Module
