@@ -51,13 +51,13 @@ Public Class RioDeJaneiro
     End Sub
 
     ''' <summary>
-    ''' This only checks that the player has at least 2 money. It reveals Button16, so the MLG
-    ''' purchase needs this one first.
+    ''' Costs 3 money. It reveals Button16, so the MLG purchase needs this one first.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        If Label3.Text < 2 Then
+        If Label3.Text < 3 Then
             MessageBox.Show("Você não tem dinheiro suficiente pra sofrer com essa piada.", "Que bom!")
         Else
+            Label3.Text = Label3.Text - 3
             PictureBox1.Visible = True
             Button4.Enabled = False
             Label12.Text = "Comprado!"
