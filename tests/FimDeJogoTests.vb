@@ -6,6 +6,13 @@ Public Class FimDeJogoTests
         Perder(My.Forms.DentroDoBanco.Button2, "Vacilão >:(")
         Perder(My.Forms.DepoisDoBanco.Button2, "Você nunca mais poderá ser um roubador :c")
         Perder(My.Forms.Brechó.Button2, "Game Over")
+        Perder(My.Forms.FinalDown.Button2, "Clique três vezes em Loja do Jorjão na primeira fase para voltar no início desta missão.")
+        Perder(My.Forms.FinalTOP_ElevadorMirrorsEdge.Button1, "Clique três vezes em Loja do Jorjão na primeira fase para voltar no início desta missão.")
+        For Each escolha In {"Button2", "Button3", "Button4", "Button6"}
+            Perder(My.Forms.Final3.Controls(escolha), "Game Over")
+        Next
+        Perder(My.Forms.Final4.Button3, "Caso eu faça mais uma atualização irei colocar as conquistas On-Line, por enquanto vai ficar só na sua imaginação :D")
+        Perder(My.Forms.Final4.Button4, "Caso eu faça mais uma atualização irei colocar as conquistas On-Line, por enquanto vai ficar só na sua imaginação :D")
     End Sub
 
     Private Shared Sub Perder(escolha As Control, ultimaMensagem As String)

@@ -1,15 +1,11 @@
 ''' <summary>Jobs of the first phase, Form1, started as the game starts it.</summary>
 Public Class InicioTests
-    Implements IDisposable
+    Inherits Partida
 
     Private ReadOnly Inicio As Form1 = My.Forms.Form1
 
     Public Sub New()
         Inicio.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Application.Exit()
     End Sub
 
     <Fact>

@@ -8,9 +8,14 @@ Module Jogador
     Private ReadOnly TextoDaCaixa As FieldInfo =
         GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
 
-    ''' <summary>Clicks the control; returns the texts of the messages it showed.</summary>
+    ''' <summary>Clicks the control, opening its tab first; returns the texts of the messages it showed.</summary>
     Function Clicar(controle As Control) As List(Of String)
         Return Responder(Sub()
+                             Dim aba = controle.Parent
+                             Do Until aba Is Nothing OrElse TypeOf aba Is TabPage
+                                 aba = aba.Parent
+                             Loop
+                             If aba IsNot Nothing Then DirectCast(aba.Parent, TabControl).SelectedTab = DirectCast(aba, TabPage)
                              If TypeOf controle Is Button Then
                                  DirectCast(controle, Button).PerformClick()
                              Else
@@ -49,3 +54,13 @@ Module Jogador
         Return textos
     End Function
 End Module
+
+''' <summary>Each test plays its own game: whatever it leaves open is closed afterwards.</summary>
+Public MustInherit Class Partida
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Only when the game is still open, so that at most one quit message is left for Responder.
+        If Application.OpenForms.Count > 0 Then Application.Exit()
+    End Sub
+End Class
