@@ -1,5 +1,7 @@
 ''' <summary>Every scene's losing choice ends the game, closing every form, after its messages.</summary>
 Public Class FimDeJogoTests
+    Inherits Partida
+
     <Fact>
     Public Sub LosingChoices_EndTheGame_AfterTheirMessages()
         Perder(My.Forms.BancoFrente.Button2, "Nice try bro :(")

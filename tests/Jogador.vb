@@ -45,10 +45,10 @@ Module Jogador
                                               caixa.Close()
                                           Next
                                       End Sub
-            ' Under Mono, Application.Exit leaves a quit message behind that would end the next modal
-            ' loop at once; pumping first takes it.
-            Application.DoEvents()
             fechador.Start()
+            ' Under Mono, Application.Exit leaves a quit message behind that would end the next modal
+            ' loop at once; pumping first takes it. A timer of the game may show a message here too.
+            Application.DoEvents()
             acao()
         End Using
         Return textos
