@@ -21,6 +21,7 @@ Public Class Brechó
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         MessageBox.Show("Você decide entrar na brechó like a batman. Mas vc quebrou a cara... Literalmente.")
         MessageBox.Show("Game Over")
+        Application.Exit()
     End Sub
 
 End Class

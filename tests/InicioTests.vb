@@ -21,15 +21,17 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub ThriftShop_OpensBesideForm1_AndItsWinningChoiceHidesOnlyItself()
+    Public Sub ThriftShop_OpensBesideForm1_ItsWinningChoiceHidesOnlyItself_AndTheBatmanChoiceEndsTheGame()
         Clicar(Inicio.Button2)
         Dim brecho = My.Forms.Brechó
         Assert.True(brecho.Visible)
         Assert.True(Inicio.Visible)
-        Assert.Equal({"Você decide entrar na brechó like a batman. Mas vc quebrou a cara... Literalmente.", "Game Over"}, Clicar(brecho.Button3))
         Assert.Equal(2, Clicar(brecho.Button1).Count)
         Assert.False(brecho.Visible)
         Assert.True(Inicio.Visible)
+        Clicar(Inicio.Button2)
+        Assert.Equal({"Você decide entrar na brechó like a batman. Mas vc quebrou a cara... Literalmente.", "Game Over"}, Clicar(brecho.Button3))
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
